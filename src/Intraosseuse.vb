@@ -35,5 +35,6 @@ Public Class intraosseuse
         ' A new description form each time, shown modally.
         Dim VIO2 As New intraosseuse2
         VIO2.ShowDialog()
+        VIO2.Dispose()
     End Sub
 End Class

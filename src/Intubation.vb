@@ -39,6 +39,7 @@ Public Class intubation
         ' Shown modally, so this screen waits until the table closes.
         Dim TDM As New Materiel
         TDM.ShowDialog()
+        TDM.Dispose()
 
     End Sub
 End Class
