@@ -12,10 +12,10 @@ Public Class intubation
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim age As Decimal
-        Dim Uti As Decimal
+        Dim taille As Decimal
         Dim sonde As Decimal
         age = NumericUpDown1.Value
-        Uti = 0
+        taille = 0
         sonde = 0
         If RadioButton1.Checked Then sonde = 14
         If RadioButton2.Checked Then sonde = 16
@@ -26,8 +26,8 @@ Public Class intubation
         If RadioButton1.Checked = True Or RadioButton2.Checked = True Then
             ' Cuffed adds 14, uncuffed adds 16, then the sum is divided by 4: age 4 gives 4.5
             ' cuffed or 5 uncuffed.
-            Uti = (age + sonde) / 4
-            TextBox1.Text = Uti.ToString
+            taille = (age + sonde) / 4
+            TextBox1.Text = taille.ToString
         End If
     End Sub
 
